@@ -31,6 +31,7 @@ Public Class Form1
                     Registry.CurrentUser.OpenSubKey(
                         "Software\Microsoft\Windows\CurrentVersion\Explorer\Taskband", True)
             widthvalue = CInt(regkey.GetValue("MaxThumbSizePx"))
+            regkey.Close()
             ' TrackBar1 accepts only 200 to 1000, so an out-of-range stored value throws and the
             ' Catch falls back to 250. For example, a missing value reads as 0 and the text-only
             ' marker reads as 1, and both land on 250.
@@ -47,6 +48,7 @@ Public Class Form1
                     Registry.CurrentUser.OpenSubKey(
                         "Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", True)
             delayvalue = CInt(regkey.GetValue("ExtendedUIHoverTime"))
+            regkey.Close()
             ' TrackBar2 runs from 0 to 1000. A missing value reads as 0 and is shown as 0, while
             ' the disable marker 1000000 throws and falls back to 400.
             TrackBar2.Value = delayvalue
@@ -64,6 +66,7 @@ Public Class Form1
             ' MaxThumbSizePx also carries the text-only mode. Apply writes 1 there when CheckBox1
             ' is ticked, so 1 is read back as that mode rather than as a size.
             onoroff = CInt(regkey.GetValue("MaxThumbSizePx"))
+            regkey.Close()
             If onoroff = 1 Then
                 CheckBox1.CheckState = CheckState.Checked
             Else
@@ -79,6 +82,7 @@ Public Class Form1
                 Registry.CurrentUser.OpenSubKey(
                     "Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", True)
             disablevalue = CInt(regkey.GetValue("ExtendedUIHoverTime"))
+            regkey.Close()
             ' The value 1000000 is the marker Apply writes when previews are disabled, so only
             ' that exact value ticks CheckBox2.
             If disablevalue = 1000000 Then
@@ -98,6 +102,7 @@ Public Class Form1
                     Registry.CurrentUser.OpenSubKey(
                         "Software\Microsoft\Windows\CurrentVersion\Explorer\Taskband", True)
             regkey.SetValue("MaxThumbSizePx", 1, RegistryValueKind.DWord)
+            regkey.Close()
         Else
             Try
                 regkey =
@@ -109,6 +114,8 @@ Public Class Form1
                 regkey.SetValue("MaxThumbSizePx", Width.Text, RegistryValueKind.DWord)
             Catch ex As Exception
                 MsgBox("Failed writing valuse to registry")
+            Finally
+                regkey?.Close()
             End Try
 
 
@@ -119,6 +126,7 @@ Public Class Form1
                     Registry.CurrentUser.OpenSubKey(
                         "Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", True)
             regkey.SetValue("ExtendedUIHoverTime", 1000000, RegistryValueKind.DWord)
+            regkey.Close()
         Else
             Try
                 regkey =
@@ -129,6 +137,8 @@ Public Class Form1
                 regkey.SetValue("ExtendedUIHoverTime", Delay.Text, RegistryValueKind.DWord)
             Catch ex As Exception
                 MsgBox("Failed writing valuse to registry")
+            Finally
+                regkey?.Close()
             End Try
 
 
@@ -150,6 +160,8 @@ Public Class Form1
             regkey.DeleteValue("MaxThumbSizePx")
         Catch ex As Exception
 
+        Finally
+            regkey?.Close()
         End Try
         regkey =
                 Registry.CurrentUser.OpenSubKey(
@@ -157,6 +169,7 @@ Public Class Form1
         ' The hover delay is written as 400 rather than deleted, matching the default the form
         ' shows.
         regkey.SetValue("ExtendedUIHoverTime", 400, RegistryValueKind.DWord)
+        regkey.Close()
         MsgBox("Logoff and login back to see changes")
 
     End Sub
